@@ -12,7 +12,7 @@ Public Class MasterTests
         Return frm
     End Function
 
-    Friend Shared Sub DeleteSettings()
+    Private Shared Sub DeleteSettings()
         On Error Resume Next
         DeleteSetting("BorderlessPrint")
     End Sub
