@@ -9,6 +9,7 @@ Public Class frmMaster
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         If txtPath.Text.Trim = "" Then Exit Sub
         Try
+            If Bitmap IsNot Nothing Then Bitmap.Dispose()
             Bitmap = Nothing
             Bitmap = New Bitmap(txtPath.Text)
         Catch ex As Exception
