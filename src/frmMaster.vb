@@ -13,7 +13,7 @@ Public Class frmMaster
             Bitmap = Nothing
             Bitmap = New Bitmap(txtPath.Text)
         Catch ex As Exception
-            Dim msg As MsgBoxResult = MsgBox(ex.Message, vbCritical)
+            MsgBox(ex.Message, vbCritical)
             Err.Clear()
             Exit Sub
         End Try
@@ -88,7 +88,7 @@ Public Class frmMaster
                 End If
             End Using
         Catch ex As Exception
-            Dim msg As MsgBoxResult = MsgBox(ex.Message, vbCritical)
+            MsgBox(ex.Message, vbCritical)
             Err.Clear()
             Exit Sub
         End Try
