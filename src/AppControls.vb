@@ -27,8 +27,8 @@ Public Class XOptionButton
 	Inherits RadioButton
 
 	Private mouseOver As Boolean = False
-	Private circleWidth As Integer = 60
-	Private roundnct As Integer = 32
+	Private pillWidth As Integer = 60
+	Private pillHeight As Integer = 32
 	Private offset As Integer = 3
 
 	Public Sub New()
@@ -47,7 +47,7 @@ Public Class XOptionButton
 		Dim textSize As Size = TextRenderer.MeasureText(Text, Font)
 		' Width is the 60-pixel pill, a 12-pixel gap and the caption; for a 90x15 caption this
 		' gives 162x36.
-		Return New Size(circleWidth + 12 + textSize.Width, Math.Max(roundnct + 4, textSize.Height + 4))
+		Return New Size(pillWidth + 12 + textSize.Width, Math.Max(pillHeight + 4, textSize.Height + 4))
 	End Function
 
 	Protected Overrides Sub OnMouseEnter(e As EventArgs)
@@ -75,8 +75,8 @@ Public Class XOptionButton
 		Dim baseColor As Color = If(Checked, Color.DodgerBlue, Color.LightGray)
 		' Hover lightens the blue pill but slightly darkens the gray one.
 		Dim hoverVeil As Color = If(Checked, Color.FromArgb(30, Color.White), Color.FromArgb(15, Color.Black))
-		Dim btnColor As Color = Color.White
-		Dim btnRect As Rectangle = New Rectangle(1, (Height - roundnct) \ 2, circleWidth, roundnct)
+		Dim knobColor As Color = Color.White
+		Dim btnRect As Rectangle = New Rectangle(1, (Height - pillHeight) \ 2, pillWidth, pillHeight)
 		' An arc diameter close to the full height makes the ends fully round.
 		Dim pathDia As Integer = btnRect.Height - 1
 
@@ -93,11 +93,11 @@ Public Class XOptionButton
 
 		' The knob is 26 pixels wide and sits 3 pixels inside the pill, at x=32 when checked and
 		' x=4 when not.
-		Dim dia As Integer = roundnct - (offset * 2)
+		Dim dia As Integer = pillHeight - (offset * 2)
 		Dim x As Integer = If(Checked, btnRect.Right - dia - offset, btnRect.Left + offset)
 		Dim y As Integer = btnRect.Top + offset
-		Using betnDrillBrush As New SolidBrush(btnColor)
-			g.FillEllipse(betnDrillBrush, x, y, dia, dia)
+		Using knobBrush As New SolidBrush(knobColor)
+			g.FillEllipse(knobBrush, x, y, dia, dia)
 		End Using
 
 		Dim textStartX As Integer = btnRect.Right + 12
@@ -106,20 +106,20 @@ Public Class XOptionButton
 	End Sub
 
 	''' <summary>
-	''' radii is used as the arc diameter and is clamped to the rectangle so the corner arcs never
+	''' The arc diameter is clamped to the rectangle so the corner arcs never
 	''' overrun it.
 	''' </summary>
-	Private Function GetRoundRectPath(r As Rectangle, radii As Integer) As GraphicsPath
+	Private Function GetRoundRectPath(r As Rectangle, diameter As Integer) As GraphicsPath
 		Dim path As New GraphicsPath()
-		Dim usedRadii As Integer = radii
+		Dim usedDiameter As Integer = diameter
 
-		If usedRadii > r.Height Then usedRadii = r.Height
-		If usedRadii > r.Width Then usedRadii = r.Width
+		If usedDiameter > r.Height Then usedDiameter = r.Height
+		If usedDiameter > r.Width Then usedDiameter = r.Width
 
-		path.AddArc(r.X, r.Y, usedRadii, usedRadii, 180, 90)
-		path.AddArc(r.Right - usedRadii, r.Y, usedRadii, usedRadii, 270, 90)
-		path.AddArc(r.Right - usedRadii, r.Bottom - usedRadii, usedRadii, usedRadii, 0, 90)
-		path.AddArc(r.X, r.Bottom - usedRadii, usedRadii, usedRadii, 90, 90)
+		path.AddArc(r.X, r.Y, usedDiameter, usedDiameter, 180, 90)
+		path.AddArc(r.Right - usedDiameter, r.Y, usedDiameter, usedDiameter, 270, 90)
+		path.AddArc(r.Right - usedDiameter, r.Bottom - usedDiameter, usedDiameter, usedDiameter, 0, 90)
+		path.AddArc(r.X, r.Bottom - usedDiameter, usedDiameter, usedDiameter, 90, 90)
 		path.CloseFigure()
 		Return path
 	End Function
